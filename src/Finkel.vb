@@ -1,0 +1,3 @@
+Public Class Finkel
+
+End Class

@@ -1,0 +1,6 @@
+Public Class frmAbout
+
+    Private Sub frmAbout_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        lbl_title.Text = My.Application.Info.Title & ", version " & My.Application.Info.Version.ToString
+    End Sub
+End Class
