@@ -1,5 +1,3 @@
-Imports System.Threading
-
 ''' <summary>
 ''' Runs each test's body on one thread, which owns the forms and their default instances as the
 ''' program's own thread does, with MainFrm shown. A test never closes MainFrm.
