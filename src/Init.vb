@@ -29,7 +29,6 @@ Module Init
         PlayerSequence(1) = New Player With {.myAlias = "Player 2", .myWay = -1, .myPawn = Board.purple_counter1.Image,
             .myCounters = {Board.purple_counter1, Board.purple_counter2, Board.purple_counter3, Board.purple_counter4,
                            Board.purple_counter5, Board.purple_counter6, Board.purple_counter7, Board.purple_counter8}}
-        CurrentPlayer = 0
     End Sub
 
     Public Sub InitCounters()
