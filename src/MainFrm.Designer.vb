@@ -53,10 +53,10 @@ Partial Class MainFrm
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator()
         Me.ExitGameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AboutAgonTheQueensGuardsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ProfessorFinkelsAgonGameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GameRulesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutZohnAhlToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutProfessorIrvingFinkelToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ProfessorFinkelsZohnAhlGameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.lbl_status = New System.Windows.Forms.StatusStrip()
         Me.status = New System.Windows.Forms.ToolStripStatusLabel()
         Me.c2 = New System.Windows.Forms.PictureBox()
@@ -423,34 +423,34 @@ Partial Class MainFrm
         '
         'HelpToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2, Me.AboutAgonTheQueensGuardsToolStripMenuItem, Me.ToolStripMenuItem3, Me.ProfessorFinkelsAgonGameToolStripMenuItem})
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GameRulesToolStripMenuItem, Me.AboutZohnAhlToolStripMenuItem, Me.AboutProfessorIrvingFinkelToolStripMenuItem, Me.ProfessorFinkelsZohnAhlGameToolStripMenuItem})
         Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
         Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
         Me.HelpToolStripMenuItem.Text = "Help"
         '
-        'ToolStripMenuItem2
+        'GameRulesToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(295, 22)
-        Me.ToolStripMenuItem2.Text = "Game Rules ..."
+        Me.GameRulesToolStripMenuItem.Name = "GameRulesToolStripMenuItem"
+        Me.GameRulesToolStripMenuItem.Size = New System.Drawing.Size(295, 22)
+        Me.GameRulesToolStripMenuItem.Text = "Game Rules ..."
         '
-        'AboutAgonTheQueensGuardsToolStripMenuItem
+        'AboutZohnAhlToolStripMenuItem
         '
-        Me.AboutAgonTheQueensGuardsToolStripMenuItem.Name = "AboutAgonTheQueensGuardsToolStripMenuItem"
-        Me.AboutAgonTheQueensGuardsToolStripMenuItem.Size = New System.Drawing.Size(295, 22)
-        Me.AboutAgonTheQueensGuardsToolStripMenuItem.Text = "About Zohn Ahl ..."
+        Me.AboutZohnAhlToolStripMenuItem.Name = "AboutZohnAhlToolStripMenuItem"
+        Me.AboutZohnAhlToolStripMenuItem.Size = New System.Drawing.Size(295, 22)
+        Me.AboutZohnAhlToolStripMenuItem.Text = "About Zohn Ahl ..."
         '
-        'ToolStripMenuItem3
+        'AboutProfessorIrvingFinkelToolStripMenuItem
         '
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(295, 22)
-        Me.ToolStripMenuItem3.Text = "About Professor Irving Finkel ..."
+        Me.AboutProfessorIrvingFinkelToolStripMenuItem.Name = "AboutProfessorIrvingFinkelToolStripMenuItem"
+        Me.AboutProfessorIrvingFinkelToolStripMenuItem.Size = New System.Drawing.Size(295, 22)
+        Me.AboutProfessorIrvingFinkelToolStripMenuItem.Text = "About Professor Irving Finkel ..."
         '
-        'ProfessorFinkelsAgonGameToolStripMenuItem
+        'ProfessorFinkelsZohnAhlGameToolStripMenuItem
         '
-        Me.ProfessorFinkelsAgonGameToolStripMenuItem.Name = "ProfessorFinkelsAgonGameToolStripMenuItem"
-        Me.ProfessorFinkelsAgonGameToolStripMenuItem.Size = New System.Drawing.Size(295, 22)
-        Me.ProfessorFinkelsAgonGameToolStripMenuItem.Text = "Professor Finkel's Zohn Ahl Game (PDF) ..."
+        Me.ProfessorFinkelsZohnAhlGameToolStripMenuItem.Name = "ProfessorFinkelsZohnAhlGameToolStripMenuItem"
+        Me.ProfessorFinkelsZohnAhlGameToolStripMenuItem.Size = New System.Drawing.Size(295, 22)
+        Me.ProfessorFinkelsZohnAhlGameToolStripMenuItem.Text = "Professor Finkel's Zohn Ahl Game (PDF) ..."
         '
         'lbl_status
         '
@@ -995,10 +995,10 @@ Partial Class MainFrm
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ExitGameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutAgonTheQueensGuardsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ProfessorFinkelsAgonGameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GameRulesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutZohnAhlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutProfessorIrvingFinkelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProfessorFinkelsZohnAhlGameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents lbl_status As System.Windows.Forms.StatusStrip
     Friend WithEvents status As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents c2 As System.Windows.Forms.PictureBox

@@ -4,15 +4,15 @@ Imports System.ComponentModel
 
 Public Class MainFrm
 
-    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub AboutProfessorIrvingFinkelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutProfessorIrvingFinkelToolStripMenuItem.Click
         Finkel.ShowDialog()
     End Sub
 
-    Private Sub AboutAgonTheQueensGuardsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutAgonTheQueensGuardsToolStripMenuItem.Click
+    Private Sub AboutZohnAhlToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutZohnAhlToolStripMenuItem.Click
         frmAbout.ShowDialog()
     End Sub
 
-    Private Sub ProfessorFinkelsAgonGameToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProfessorFinkelsAgonGameToolStripMenuItem.Click
+    Private Sub ProfessorFinkelsZohnAhlGameToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProfessorFinkelsZohnAhlGameToolStripMenuItem.Click
         Try
             ' The PDF is expected in the application directory. A missing file only shows a
             ' message.
@@ -32,7 +32,7 @@ Public Class MainFrm
 
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub GameRulesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GameRulesToolStripMenuItem.Click
         ' Rules.chm is expected in the same folder as the running executable.
         Dim chmpath As String = IO.Path.GetDirectoryName(System.Environment.GetCommandLineArgs()(0)) & "\Rules.chm"
         Windows.Forms.Help.ShowHelp(Me, chmpath)

@@ -44,12 +44,12 @@ Public Class DialogTests
                                Title = Program.frmAbout.lbl_title.Text
                                Program.frmAbout.btn_ok.PerformClick()
                            End Sub)
-                    Board.AboutAgonTheQueensGuardsToolStripMenuItem.PerformClick()
+                    Board.AboutZohnAhlToolStripMenuItem.PerformClick()
                     Answer(Sub()
                                AboutFinkel = Program.Finkel.lbl_finkel.Text
                                Program.Finkel.btn_ok.PerformClick()
                            End Sub)
-                    Board.ToolStripMenuItem3.PerformClick()
+                    Board.AboutProfessorIrvingFinkelToolStripMenuItem.PerformClick()
                     Assert.Equal("Zohn Ahl, version 1.0.0.0", Title)
                     Assert.Contains("British Museum", AboutFinkel)
                     Assert.False(Program.frmAbout.Visible)
