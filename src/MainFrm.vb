@@ -232,11 +232,11 @@ Public Class MainFrm
         NewGameToolStripMenuItem_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub pb_new_game_MouseEnter(sender As Object, e As EventArgs) Handles pb_new.MouseEnter
+    Private Sub pb_new_MouseEnter(sender As Object, e As EventArgs) Handles pb_new.MouseEnter
         pb_new.Image = graphics.pb_new_gotfocus.Image
     End Sub
 
-    Private Sub pb_new_game_MouseLeave(sender As Object, e As EventArgs) Handles pb_new.MouseLeave
+    Private Sub pb_new_MouseLeave(sender As Object, e As EventArgs) Handles pb_new.MouseLeave
         pb_new.Image = graphics.pb_new.Image
     End Sub
 
